@@ -1,4 +1,5 @@
 Partial Public Class frmTimer
+    Private time As Integer
 
     Public Sub New()
         MyBase.New()
@@ -36,8 +37,8 @@ Partial Public Class frmTimer
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        a += 1
-        lblTime.Text = a
+        time += 1
+        lblTime.Text = time
 
     End Sub
 
