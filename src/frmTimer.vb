@@ -16,7 +16,7 @@ Partial Public Class frmTimer
         Application.Run(New frmTimer)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTimer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Nothing counts until Start, and Stop and Resume stay disabled because there is no run
         ' yet to stop or resume.
         Timer1.Enabled = False
